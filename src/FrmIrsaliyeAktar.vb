@@ -3,7 +3,7 @@ Imports System.ServiceModel
 Imports TfonCommon
 Imports TfonCommon.Tfon
 Imports TfonIrsaliyeForms
-Imports TelreDor.TelreDor
+Imports TelreDor
 
 ''' <summary>
 ''' Lists service and parts-sales invoices for a date range, and transfers the selected rows as

@@ -1,7 +1,7 @@
 Imports System.Net.NetworkInformation
 Imports System.Net
 
-Namespace TelreDor.NorsanoLibrary.Manage
+Namespace NorsanoLibrary.Manage
 ''' <summary>
 ''' Each new instance reads the host name, IP address and MAC address once, when it is constructed.
 ''' </summary>

@@ -4,8 +4,8 @@ Imports System.Text
 Imports TfonCommon.Tfon
 Imports TfonCommon
 Imports TelreDor.SNorsano
-Imports TelreDor.TelreDor.NorsanoLibrary.Data.Model
-Namespace TelreDor.NorsanoLibrary.Manage
+Imports TelreDor.NorsanoLibrary.Data.Model
+Namespace NorsanoLibrary.Manage
 ''' <summary>
 ''' Pulls service and parts-sales invoices from the web service into TINVOICE and TINVOICEDETAIL and
 ''' lists the pending ones. It also posts a chosen invoice as a delivery note and logs each step in

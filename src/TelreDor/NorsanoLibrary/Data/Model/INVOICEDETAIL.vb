@@ -1,4 +1,4 @@
-Namespace TelreDor.NorsanoLibrary.Data.Model
+Namespace NorsanoLibrary.Data.Model
     ''' <summary>
     ''' Plain property bag with no validation or derived values. Nothing keeps the amount, cost and
     ''' price fields consistent with each other, so the code that fills a line must set every

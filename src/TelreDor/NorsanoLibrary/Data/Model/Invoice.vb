@@ -1,4 +1,4 @@
-Namespace TelreDor.NorsanoLibrary.Data.Model
+Namespace NorsanoLibrary.Data.Model
 ''' <summary>
 ''' This class holds the data for one invoice in the ERP integration and checks none of the rules
 ''' described in its property notes. Details is Nothing until it is assigned. DetailRowCount is
