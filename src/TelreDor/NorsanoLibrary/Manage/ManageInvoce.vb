@@ -190,8 +190,8 @@ Public Class ManageInvoce
     End Function
 
     ''' <summary>
-    ''' The cases are numbers, so the text is compared as a number. "01" matches 1 as well, and
-    ''' empty or non-numeric text throws, which the Catch passes on. Other numbers give "".
+    ''' The Case values are numbers, but they are converted to the text's type and compared as
+    ''' text: only "1", "2", "3" and "5" match, and anything else ("01", non-numeric text) gives "".
     ''' </summary>
     Function ConvertMainArea(mainArea As String) As String
         Try
