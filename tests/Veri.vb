@@ -13,10 +13,13 @@ Public Module Veri
         End Using
     End Function
 
+    ''' <summary>Empties the program's tables and the ERP rows that transfers write; the seed cards stay.</summary>
     Public Sub Temizle()
-        For Each tablo In {"TINVOICE", "TINVOICEDETAIL", "TBAGLANTI"}
+        For Each tablo In {"TINVOICE", "TINVOICEDETAIL", "TBAGLANTI", "STKKART", "STKMUHBAGLANTI", "HIZMET", "IRSFIS", "IRSHAR", "IRSFISTOPLAM", "ACIKLAMALAR", "KIMLIKLER"}
             Sorgu("DELETE FROM {db}.." & tablo)
         Next
+        Sorgu("DELETE FROM {db}..CARKART WHERE CARKOD NOT IN (@p0, @p1)", "120 0001", "120 0002")
+        Sorgu("DELETE FROM {db}..ADRESLER WHERE ADRKOD1 NOT IN (@p0, @p1)", "120 0001", "120 0002")
     End Sub
 
     Public Function Fatura(headerId As String, tarih As Date, ParamArray satirlar() As INVOICEDETAIL) As INVOICE
