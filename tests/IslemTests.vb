@@ -7,8 +7,8 @@ Public Class IslemTests
         Temizle()
     End Sub
 
-    Shared Function Listele(Optional sifre As String = "Servis.3301") As FrmIrsaliyeAktar
-        File.WriteAllLines(Path.Combine(Application.StartupPath, "BorusanGiris.ini"), {"[GirisBilgileri]", "Username=bayi3301", "Password=" & sifre, "ApplicationId=12", "BranchCode=3301", "OtoAktarimZamanlamasi=0"})
+    Shared Function Listele(Optional sifre As String = "Servis.3301", Optional aralik As String = "0") As FrmIrsaliyeAktar
+        IniYaz(sifre, aralik)
         Dim f = CType(Program.AnaForm({}), FrmIrsaliyeAktar)
         f.Show()
         Application.DoEvents()

@@ -22,9 +22,18 @@ Public Module Veri
         Sorgu("DELETE FROM {db}..ADRESLER WHERE ADRKOD1 NOT IN (@p0, @p1)", "120 0001", "120 0002")
     End Sub
 
+    Public Function LogDosyasi() As String
+        Return Path.Combine(Application.StartupPath, "BorusanServicesLog", Now.ToString("yyyy_MM_dd") & ".tfon")
+    End Function
+
+    Public Sub IniYaz(Optional sifre As String = "Servis.3301", Optional aralik As String = "0")
+        File.WriteAllLines(Path.Combine(Application.StartupPath, "BorusanGiris.ini"), {"[GirisBilgileri]", "Username=bayi3301", "Password=" & sifre, "ApplicationId=12", "BranchCode=3301", "OtoAktarimZamanlamasi=" & aralik})
+    End Sub
+
     Public Function Fatura(headerId As String, tarih As Date, ParamArray satirlar() As INVOICEDETAIL) As INVOICE
-        For Each s In satirlar
-            s.HeaderId = headerId
+        For i = 0 To satirlar.Length - 1
+            satirlar(i).HeaderId = headerId
+            satirlar(i).DocumentLineNo = i + 1
         Next
         Return New INVOICE With {.HeaderId = headerId, .DocumentNo = "D-" & headerId, .CreatedDate = tarih, .FiStatus = 1,
                                  .DetailRowCount = satirlar.Length, .Details = satirlar.ToList()}
