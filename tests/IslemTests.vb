@@ -62,4 +62,70 @@ Public Class IslemTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub CheckingRowsEnablesBothActionsAndUncheckingAllDisablesThem()
+        Dim f = Listele()
+        Try
+            Kutular.Calistir(Sub() f.btnListele.PerformClick())
+            f.GridViewFatList.SelectRow(0)
+            f.GridViewFatList.SelectRow(1)
+            Assert.True(f.btnAktar.Enabled AndAlso f.btnAktarildi.Enabled)
+            f.GridViewFatList.UnselectRow(0)
+            Assert.True(f.btnAktar.Enabled AndAlso f.btnAktarildi.Enabled)
+            f.GridViewFatList.UnselectRow(1)
+            Assert.False(f.btnAktar.Enabled OrElse f.btnAktarildi.Enabled)
+        Finally
+            f.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AktarildiAsksThenMarksTheCheckedRowsAndListsAgain()
+        Dim f = Listele()
+        Try
+            Kutular.Calistir(Sub() f.btnListele.PerformClick())
+            Sec(f, "SF3301002401", "PF3301000815")
+            Assert.Single(Kutular.Calistir(Sub() f.btnAktarildi.PerformClick(), DialogResult.Cancel))
+            Assert.Equal(3, f.GridViewFatList.RowCount)
+
+            Dim metinler = Kutular.Calistir(Sub() f.btnAktarildi.PerformClick(), DialogResult.OK)
+            Assert.Equal(2, metinler.Count)
+            Assert.Contains("İşaretlenen İrsaliye Sayısı : 2", metinler(1))
+            Assert.Equal({"SF3301002402"}, Belgeler(f))
+            Assert.Equal(0, Sorgu("SELECT COUNT(*) FROM {db}..IRSFIS").Rows(0)(0))
+        Finally
+            f.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AutoRefreshListsAtTheIniIntervalAndNotAtZero()
+        For Each aralik In {"0", "200"}
+            Dim f = Listele(aralik:=aralik)
+            Try
+                Dim bitis = Now.AddSeconds(3)
+                While f.GridViewFatList.RowCount = 0 AndAlso Now < bitis
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(20)
+                End While
+                Assert.Equal(If(aralik = "0", 0, 3), f.GridViewFatList.RowCount)
+            Finally
+                f.Dispose()
+            End Try
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub WrongCredentialsReachTheUserAndTheLogFile()
+        Dim f = Listele("yanlis")
+        Try
+            Dim metinler = Kutular.Calistir(Sub() f.btnListele.PerformClick())
+            Assert.Equal({"Kullanıcı adı, şifre veya uygulama numarası hatalı."}, metinler)
+            Assert.Contains(metinler(0), File.ReadAllText(LogDosyasi()))
+            Assert.Equal(0, f.GridViewFatList.RowCount)
+        Finally
+            f.Dispose()
+        End Try
+    End Sub
+
 End Class

@@ -57,4 +57,17 @@ Public Class ManageInvoceTests
         Assert.Equal({"H1:4", "H2:1"}, Sorgu("SELECT HeaderId, FiStatus FROM {db}..TINVOICE ORDER BY HeaderId").Rows.Cast(Of DataRow).Select(Function(r) r(0) & ":" & r(1)))
     End Sub
 
+    <Fact>
+    Public Sub ListingBoundsAreInclusiveAndYearOneOr1900MeansNoBound()
+        IniYaz()
+        Dim manage As New ManageInvoce
+        manage.AktarTemp(New List(Of INVOICE) From {Fatura("H1", #1/10/2020#), Fatura("H2", #1/20/2020 11:00 PM#), Fatura("H3", #1/21/2020#)})
+        Dim liste = Function(bas As Date, bit As Date) manage.ServisFaturaListesi(bas, bit).Select(Function(i) i.HeaderId).Where(Function(h) h.StartsWith("H")).OrderBy(Function(h) h).ToArray()
+
+        Assert.Equal({"H1", "H2"}, liste(#1/10/2020#, #1/20/2020 11:00 PM#))
+        Assert.Equal({"H2", "H3"}, liste(#1/11/2020#, Nothing))
+        Assert.Equal({"H1", "H2", "H3"}, liste(#1/1/1900#, #1/1/1900#))
+        Assert.Equal(3, manage.ParcaSatisFaturaListesi(#1/1/1900#, #1/21/2020#).Count)
+    End Sub
+
 End Class
