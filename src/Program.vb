@@ -11,6 +11,9 @@ Module Program
     End Sub
 
     Sub Ayarla()
+        ' Under Mono a blocking web service call from the form's thread can wait on a completion
+        ' posted back to that same thread; without the forms' synchronization context it cannot.
+        WindowsFormsSynchronizationContext.AutoInstall = False
         Dim ayar = Configuration.ConfigurationManager.AppSettings
         TfonCommon.Islemler.Command.Connection = New SqlClient.SqlConnection(Configuration.ConfigurationManager.ConnectionStrings("Tfon").ConnectionString)
         TfonCommon.Islemler.ApplicationName = ayar("ApplicationName")

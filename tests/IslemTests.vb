@@ -110,6 +110,8 @@ Public Class IslemTests
                 End While
                 Assert.Equal(If(aralik = "0", 0, 3), f.GridViewFatList.RowCount)
             Finally
+                ' The program ends with its form; here the timer is stopped so it lists no more.
+                CType(f.GetType().GetProperty("timer", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), Timers.Timer)?.Stop()
                 f.Dispose()
             End Try
         Next
