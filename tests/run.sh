@@ -6,7 +6,7 @@ cd "$(dirname "$0")/.."
 bash stubs/start.sh
 dotnet build tests/TelreDor.Tests.vbproj -v q -nologo
 out=tests/bin/Debug/net48
-cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/* "$out"/
+cp "$(dotnet nuget locals global-packages -l | sed "s/^[^:]*: *//")"/xunit.runner.console/2.9.3/tools/net472/* "$out"/
 set +e
 MONO_IOMAP=all xvfb-run -a mono "$out"/xunit.console.exe "$out"/TelreDor.Tests.dll -parallel none | tee "$out"/xunit.log
 code=${PIPESTATUS[0]}
