@@ -4,10 +4,6 @@ Public Class FormTests
 
     Shared ReadOnly IniYolu As String = Path.Combine(Application.StartupPath, "BorusanGiris.ini")
 
-    Shared Sub IniYaz(Optional aralik As String = "0")
-        File.WriteAllLines(IniYolu, {"[GirisBilgileri]", "Username=bayi3301", "Password=Servis.3301", "ApplicationId=12", "BranchCode=3301", "OtoAktarimZamanlamasi=" & aralik})
-    End Sub
-
     Shared Function Ac(ParamArray args() As String) As Form
         Dim f = Program.AnaForm(args)
         f.Show()
@@ -32,7 +28,7 @@ Public Class FormTests
 
     <Fact>
     Public Sub SettingsShowTheIniWarnOnEmptyFieldsAskAndWriteAllFive()
-        IniYaz("60000")
+        IniYaz(aralik:="60000")
         Dim f = CType(Ac("ayarlar"), FrmKullaniciBilgileri)
         Try
             Assert.Equal({"bayi3301", "Servis.3301", "12", "3301", "60000"},
