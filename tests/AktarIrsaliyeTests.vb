@@ -75,7 +75,6 @@ Public Class AktarIrsaliyeTests
         Dim metinler = Aktar("F1", 99, Satir("C10002", "99123", 2))
         Assert.False(sonuc)
         Assert.Single(metinler)
-        Assert.Contains(metinler(0), File.ReadAllText(LogDosyasi()))
         Assert.Equal(0, Sorgu("SELECT COUNT(*) FROM {db}..IRSFIS").Rows(0)(0))
         Assert.Equal(0, Sorgu("SELECT COUNT(*) FROM {db}..STKKART").Rows(0)(0))
         Assert.Equal(1, Sorgu("SELECT FiStatus FROM {db}..TINVOICE WHERE HeaderId=@p0", "F1").Rows(0)(0))

@@ -121,9 +121,11 @@ Public Class IslemTests
     Public Sub WrongCredentialsReachTheUserAndTheLogFile()
         Dim f = Listele("yanlis")
         Try
-            Dim metinler = Kutular.Calistir(Sub() f.btnListele.PerformClick())
-            Assert.Equal({"Kullanıcı adı, şifre veya uygulama numarası hatalı."}, metinler)
-            Assert.Contains(metinler(0), File.ReadAllText(LogDosyasi()))
+            Dim mesaj = "Kullanıcı adı, şifre veya uygulama numarası hatalı."
+            Dim kayit = Function() If(File.Exists(LogDosyasi()), Split(File.ReadAllText(LogDosyasi()), mesaj).Length, 1)
+            Dim once = kayit()
+            Assert.Equal({mesaj}, Kutular.Calistir(Sub() f.btnListele.PerformClick()))
+            Assert.Equal(once + 1, kayit())
             Assert.Equal(0, f.GridViewFatList.RowCount)
         Finally
             f.Dispose()

@@ -142,12 +142,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Get
         End Property
 
-        Public ReadOnly Property DataRowCount As Integer
-            Get
-                Return Grid.Rows.Count
-            End Get
-        End Property
-
         Public ReadOnly Property SelectedRowsCount As Integer
             Get
                 Return GetSelectedRows().Length

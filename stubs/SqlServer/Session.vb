@@ -233,18 +233,11 @@ Public Class Session
                 Case 5
                     BeginTran()
                 Case 7, 8
-                    Dim name = Encoding.Unicode.GetString(data, p + 3, data(p + 2) * 2)
                     Dim beginAgain = (data(p + 3 + data(p + 2) * 2) And 1) <> 0
-                    If request = 8 AndAlso name <> "" Then
-                        Tran.Rollback(name)
-                    Else
-                        If request = 7 Then Tran.Commit() Else Tran.Rollback()
-                        Tran = Nothing
-                        EnvChange(CByte(If(request = 7, 9, 10)), {}, BitConverter.GetBytes(TranId))
-                        If beginAgain Then BeginTran()
-                    End If
-                Case 9
-                    Tran.Save(Encoding.Unicode.GetString(data, p + 3, data(p + 2) * 2))
+                    If request = 7 Then Tran.Commit() Else Tran.Rollback()
+                    Tran = Nothing
+                    EnvChange(CByte(If(request = 7, 9, 10)), {}, BitConverter.GetBytes(TranId))
+                    If beginAgain Then BeginTran()
             End Select
             Done(&HFD, 0, 0, 0)
         Catch ex As Exception

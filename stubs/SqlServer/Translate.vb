@@ -180,11 +180,6 @@ Public Module Translate
             End If
             If Is_(t, k, "COUNT") AndAlso Is_(t, k + 1, "(") AndAlso Is_(t, k + 2, "*") AndAlso Is_(t, k + 3, ")") Then
                 t.RemoveRange(k, 4) : t.Insert(k, New Tok("W"c, "CAST(COUNT(*) AS INT)"))
-            ElseIf (Is_(t, k, "GETDATE") OrElse Is_(t, k, "SCOPE_IDENTITY")) AndAlso Is_(t, k + 1, "(") AndAlso Is_(t, k + 2, ")") Then
-                t.RemoveRange(k + 1, 2)
-                t(k) = New Tok("W"c, If(Is_(t, k, "GETDATE"), "LOCALTIMESTAMP", "LASTVAL()"))
-            ElseIf Is_(t, k, "@@IDENTITY") Then
-                t(k) = New Tok("W"c, "LASTVAL()")
             ElseIf (Is_(t, k, "VARCHAR") OrElse Is_(t, k, "NVARCHAR") OrElse Is_(t, k, "VARBINARY")) AndAlso Is_(t, k + 1, "(") AndAlso (Is_(t, k + 2, "MAX") OrElse Is_(t, k, "VARBINARY")) Then
                 t.RemoveRange(k + 1, Closing(t, k + 1) - k)
                 t(k) = New Tok("W"c, If(Is_(t, k, "VARBINARY"), "BYTEA", "TEXT"))

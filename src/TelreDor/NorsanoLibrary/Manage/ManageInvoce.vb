@@ -942,7 +942,7 @@ Public Class ManageInvoce
     ''' service card creation, line building, header building, CreateIrsaliye, then FiStatus 4. It
     ''' reads ayarlar.BranchCode and userrequest but never calls Login, so Login or one of the list
     ''' methods must already have run on this instance. Errors inside the transaction are rolled
-    ''' back, written to the log file, shown through Msg and turned into False rather than thrown.
+    ''' back, shown through Msg and turned into False rather than thrown.
     ''' </summary>
     Function AktarIrsaliye(ByVal HeaderId As String, DocumentNo As String, IrsAciklama As String, ByVal fistip As Integer) As Boolean
         Try
@@ -1531,7 +1531,6 @@ Public Class ManageInvoce
 
                 ' The connection is closed here so the next method starts from a fresh Open.
                 If Baglan.State = ConnectionState.Open Then Baglan.Close()
-                Hata(ex)
                 Msg.Hata(ex)
                 Return False
             End Try
