@@ -108,10 +108,6 @@ Namespace TfonCommon.Tfon.Data.Eta.Manage
         Public Function CreateIrsaliye(sirket As String, list As List(Of Models.ModelIrsaliyeGrup.IRSFIS)) As List(Of Result)
             Dim results As New List(Of Result)
             For Each fis In list
-                If CInt(Scalar("SELECT COUNT(*) FROM " & MasterName & "..FISTIP WHERE FISTIPMODUL=@MODUL AND FISTIPNO=@TIP",
-                               "@MODUL", CInt(Enums.Moduller.MODUL_IRSALIYE), "@TIP", fis.IRSFISTIPI)) = 0 Then
-                    Throw New Exception("İrsaliye fiş tipi bulunamadı : " & fis.IRSFISTIPI)
-                End If
                 fis.IRSFISREFNO = CInt(Scalar("SELECT COALESCE(MAX(IRSFISREFNO), 0) + 1 FROM " & sirket & "..IRSFIS"))
                 fis.IRSFISFISNO = CInt(Scalar("SELECT COALESCE(MAX(IRSFISFISNO), 0) + 1 FROM " & sirket & "..IRSFIS WHERE IRSFISTIPI=@TIP", "@TIP", fis.IRSFISTIPI))
                 InsertRow(sirket & "..IRSFIS", fis)
