@@ -268,7 +268,7 @@ Public Class Session
     Private Function ReadValue(r As BinaryReader) As Object
         Dim t = r.ReadByte()
         Select Case t
-            Case &H26, &H68, &H6D, &H6E, &H6F, &H24, &H6A, &H6C ' INTN BITN FLTN MONEYN DATETIMN GUID DECIMALN NUMERICN
+            Case &H26, &H68, &H6F, &H6A, &H6C ' INTN BITN DATETIMN DECIMALN NUMERICN
                 r.ReadByte()
                 Dim scale As Byte = 0
                 If t = &H6A OrElse t = &H6C Then r.ReadByte() : scale = r.ReadByte()
@@ -284,34 +284,17 @@ Public Class Session
                             Case Else : Return BitConverter.ToInt64(b, 0)
                         End Select
                     Case &H68 : Return b(0) <> 0
-                    Case &H6D : Return If(n = 4, CDbl(BitConverter.ToSingle(b, 0)), BitConverter.ToDouble(b, 0))
-                    Case &H6E : Return If(n = 4, BitConverter.ToInt32(b, 0), (CLng(BitConverter.ToInt32(b, 0)) << 32) Or BitConverter.ToUInt32(b, 4)) / 10000D
                     Case &H6F
                         If n = 4 Then Return New DateTime(1900, 1, 1).AddDays(BitConverter.ToUInt16(b, 0)).AddMinutes(BitConverter.ToUInt16(b, 2))
                         Return New DateTime(1900, 1, 1).AddDays(BitConverter.ToInt32(b, 0)).AddTicks(CLng(BitConverter.ToUInt32(b, 4)) * 100000L \ 3L)
-                    Case &H24 : Return New Guid(b)
                     Case Else
                         Dim m(16) As Byte
                         Array.Copy(b, m, n)
                         Return New Decimal(BitConverter.ToInt32(m, 1), BitConverter.ToInt32(m, 5), BitConverter.ToInt32(m, 9), b(0) = 0, scale)
                 End Select
-            Case &H28, &H29, &H2A, &H2B ' DATE TIME DATETIME2 DATETIMEOFFSET
-                Dim scale = If(t = &H28, 0, r.ReadByte())
-                Dim n = r.ReadByte()
-                If n = 0 Then Return Nothing
-                Dim b = r.ReadBytes(n)
-                Dim timeLength = If(t = &H28, 0, If(scale <= 2, 3, If(scale <= 4, 4, 5)))
-                Dim ticks As Long = 0
-                For k = timeLength - 1 To 0 Step -1
-                    ticks = ticks * 256 + b(k)
-                Next
-                ticks *= CLng(Math.Pow(10, 7 - scale))
-                If t = &H29 Then Return New TimeSpan(ticks)
-                Dim days = b(timeLength) + b(timeLength + 1) * 256 + b(timeLength + 2) * 65536
-                Return New DateTime(1, 1, 1).AddDays(days).AddTicks(ticks)
-            Case &HE7, &HA7, &HEF, &HAF, &HA5, &HAD ' NVARCHAR VARCHAR NCHAR CHAR VARBINARY BINARY
+            Case &HE7 ' NVARCHAR
                 Dim max = r.ReadUInt16()
-                If t <> &HA5 AndAlso t <> &HAD Then r.ReadBytes(5)
+                r.ReadBytes(5)
                 Dim b As Byte()
                 If max = &HFFFF Then
                     b = ReadPlp(r)
@@ -320,9 +303,7 @@ Public Class Session
                     b = If(n = &HFFFF, Nothing, r.ReadBytes(n))
                 End If
                 If b Is Nothing Then Return Nothing
-                If t = &HE7 OrElse t = &HEF Then Return Encoding.Unicode.GetString(b)
-                If t = &HA7 OrElse t = &HAF Then Return Encoding.Latin1.GetString(b)
-                Return b
+                Return Encoding.Unicode.GetString(b)
             Case Else
                 Throw New NotSupportedException("parameter type 0x" & t.ToString("X2"))
         End Select
@@ -337,8 +318,6 @@ Public Class Session
         If TypeOf v Is String Then Return "'" & CStr(v).Replace("'", "''") & "'"
         If TypeOf v Is Boolean Then Return If(CBool(v), "'1'", "'0'")
         If TypeOf v Is DateTime Then Return "'" & CDate(v).ToString("yyyy-MM-dd HH:mm:ss.fffffff", Inv) & "'"
-        If TypeOf v Is Byte() Then Return "'\x" & Convert.ToHexString(CType(v, Byte())) & "'"
-        If TypeOf v Is Guid OrElse TypeOf v Is TimeSpan Then Return "'" & v.ToString() & "'"
         Dim s = Convert.ToString(v, Inv)
         Return If(s.StartsWith("-"), "(" & s & ")", s)
     End Function
