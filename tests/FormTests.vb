@@ -2,15 +2,6 @@
 Public Class FormTests
     Inherits Ortam
 
-    Shared ReadOnly IniYolu As String = Path.Combine(Application.StartupPath, "BorusanGiris.ini")
-
-    Shared Function Ac(ParamArray args() As String) As Form
-        Dim f = Program.AnaForm(args)
-        f.Show()
-        Application.DoEvents()
-        Return f
-    End Function
-
     <Fact>
     Public Sub StartOpensTheTransferFormOnTheCurrentMonthWithActionsDisabled()
         IniYaz()

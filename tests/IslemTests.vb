@@ -9,10 +9,7 @@ Public Class IslemTests
 
     Shared Function Listele(Optional sifre As String = "Servis.3301", Optional aralik As String = "0") As FrmIrsaliyeAktar
         IniYaz(sifre, aralik)
-        Dim f = CType(Program.AnaForm({}), FrmIrsaliyeAktar)
-        f.Show()
-        Application.DoEvents()
-        Return f
+        Return CType(Ac(), FrmIrsaliyeAktar)
     End Function
 
     Shared Function Belgeler(f As FrmIrsaliyeAktar) As List(Of String)

@@ -1,5 +1,10 @@
-''' <summary>Reads and empties the program's tables for the tests, through the same connection string.</summary>
+''' <summary>
+''' Reads and empties the program's tables for the tests, through the same connection string; writes
+''' the ini and opens the start's form.
+''' </summary>
 Public Module Veri
+
+    Public ReadOnly IniYolu As String = Path.Combine(Application.StartupPath, "BorusanGiris.ini")
 
     Public Function Sorgu(sql As String, ParamArray degerler() As Object) As DataTable
         Using con As New SqlConnection(TfonCommon.Islemler.Command.Connection.ConnectionString)
@@ -27,8 +32,15 @@ Public Module Veri
     End Function
 
     Public Sub IniYaz(Optional sifre As String = "Servis.3301", Optional aralik As String = "0")
-        File.WriteAllLines(Path.Combine(Application.StartupPath, "BorusanGiris.ini"), {"[GirisBilgileri]", "Username=bayi3301", "Password=" & sifre, "ApplicationId=12", "BranchCode=3301", "OtoAktarimZamanlamasi=" & aralik})
+        File.WriteAllLines(IniYolu, {"[GirisBilgileri]", "Username=bayi3301", "Password=" & sifre, "ApplicationId=12", "BranchCode=3301", "OtoAktarimZamanlamasi=" & aralik})
     End Sub
+
+    Public Function Ac(ParamArray args() As String) As Form
+        Dim f = Program.AnaForm(args)
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
 
     Public Function Fatura(headerId As String, tarih As Date, ParamArray satirlar() As INVOICEDETAIL) As INVOICE
         For i = 0 To satirlar.Length - 1
