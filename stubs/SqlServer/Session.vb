@@ -378,38 +378,31 @@ Public Class Session
             Next
             rows.Add(v)
         End While
-        ' Kinds: 2/4/8 integer of that size, b bit, d decimal, f float, t datetime2, x varbinary, s nvarchar.
+        ' Kinds: 4 int, b bit, d decimal, t datetime2, s nvarchar (any other type, as text); the
+        ' tables hold no other types and no text over 4000 characters.
         Dim kinds(n - 1) As Char
         Dim scales(n - 1) As Byte
-        Dim plp(n - 1) As Boolean
         W.Write(CByte(&H81))
         W.Write(CUShort(n))
         For c = 0 To n - 1
             Dim ft = rd.GetFieldType(c)
-            kinds(c) = If(ft Is GetType(Short), "2"c, If(ft Is GetType(Integer), "4"c, If(ft Is GetType(Long), "8"c, If(ft Is GetType(Boolean), "b"c,
-                       If(ft Is GetType(Decimal), "d"c, If(ft Is GetType(Double) OrElse ft Is GetType(Single), "f"c,
-                       If(ft Is GetType(DateTime), "t"c, If(ft Is GetType(Byte()), "x"c, "s"c))))))))
+            kinds(c) = If(ft Is GetType(Integer), "4"c, If(ft Is GetType(Boolean), "b"c,
+                       If(ft Is GetType(Decimal), "d"c, If(ft Is GetType(DateTime), "t"c, "s"c))))
             For Each row In rows
                 If row(c) Is Nothing Then Continue For
                 If kinds(c) = "s"c Then row(c) = Convert.ToString(row(c), Inv)
                 If kinds(c) = "d"c Then scales(c) = Math.Max(scales(c), CByte((Decimal.GetBits(CDec(row(c)))(3) >> 16) And 255))
-                If kinds(c) = "s"c AndAlso CStr(row(c)).Length > 4000 Then plp(c) = True
-                If kinds(c) = "x"c AndAlso CType(row(c), Byte()).Length > 8000 Then plp(c) = True
             Next
             W.Write(0)
             W.Write(CUShort(1))
             Select Case kinds(c)
-                Case "2"c, "4"c, "8"c : W.Write(New Byte() {&H26, CByte(AscW(kinds(c)) - 48)})
+                Case "4"c : W.Write(New Byte() {&H26, 4})
                 Case "b"c : W.Write(New Byte() {&H68, 1})
                 Case "d"c : W.Write(New Byte() {&H6A, 17, 38, scales(c)})
-                Case "f"c : W.Write(New Byte() {&H6D, 8})
                 Case "t"c : W.Write(New Byte() {&H2A, 7})
-                Case "x"c
-                    W.Write(CByte(&HA5))
-                    W.Write(CUShort(If(plp(c), &HFFFF, 8000)))
                 Case Else
                     W.Write(CByte(&HE7))
-                    W.Write(CUShort(If(plp(c), &HFFFF, 8000)))
+                    W.Write(CUShort(8000))
                     W.Write(Collation)
             End Select
             Dim name = rd.GetName(c)
@@ -418,27 +411,20 @@ Public Class Session
         For Each row In rows
             W.Write(CByte(&HD1))
             For c = 0 To n - 1
-                WriteValue(kinds(c), scales(c), plp(c), row(c))
+                WriteValue(kinds(c), scales(c), row(c))
             Next
         Next
         Return rows.Count
     End Function
 
-    Private Sub WriteValue(kind As Char, scale As Byte, plp As Boolean, v As Object)
+    Private Sub WriteValue(kind As Char, scale As Byte, v As Object)
         If v Is Nothing Then
-            If kind = "s"c OrElse kind = "x"c Then
-                If plp Then W.Write(&HFFFFFFFFFFFFFFFFUL) Else W.Write(CUShort(&HFFFF))
-            Else
-                W.Write(CByte(0))
-            End If
+            If kind = "s"c Then W.Write(CUShort(&HFFFF)) Else W.Write(CByte(0))
             Return
         End If
         Select Case kind
-            Case "2"c : W.Write(CByte(2)) : W.Write(CShort(v))
             Case "4"c : W.Write(CByte(4)) : W.Write(CInt(v))
-            Case "8"c : W.Write(CByte(8)) : W.Write(CLng(v))
             Case "b"c : W.Write(CByte(1)) : W.Write(CByte(If(CBool(v), 1, 0)))
-            Case "f"c : W.Write(CByte(8)) : W.Write(CDbl(v))
             Case "d"c
                 Dim d = CDec(v)
                 Dim bits = Decimal.GetBits(d)
@@ -457,24 +443,10 @@ Public Class Session
                 W.Write(CByte(8))
                 W.Write(ticks, 0, 5)
                 W.Write(days, 0, 3)
-            Case "x"c
-                WriteBytes(CType(v, Byte()), plp)
             Case Else
-                WriteBytes(Encoding.Unicode.GetBytes(CStr(v)), plp)
-        End Select
-    End Sub
-
-    Private Sub WriteBytes(b As Byte(), plp As Boolean)
-        If plp Then
-            W.Write(CULng(b.Length))
-            If b.Length > 0 Then
-                W.Write(CUInt(b.Length))
+                Dim b = Encoding.Unicode.GetBytes(CStr(v))
+                W.Write(CUShort(b.Length))
                 W.Write(b)
-            End If
-            W.Write(0UI)
-        Else
-            W.Write(CUShort(b.Length))
-            W.Write(b)
-        End If
+        End Select
     End Sub
 End Class
