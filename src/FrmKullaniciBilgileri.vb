@@ -18,7 +18,8 @@ Public Class FrmKullaniciBilgileri
             GroupControl1.Focus()
             bekle = False
         Catch ex As Exception
-
+            bekle = False
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -35,22 +36,27 @@ Public Class FrmKullaniciBilgileri
             If txtUsername.Text.Trim = "" Then
                 Msg.Mesaj("Lütfen Username Alanını Doldurun ...", True)
                 txtUsername.Focus()
+                Exit Sub
             End If
             If txtPassword.Text.Trim = "" Then
                 Msg.Mesaj("Lütfen Password Alanını Doldurun ...", True)
                 txtPassword.Focus()
+                Exit Sub
             End If
             If txtApplicationId.Text.Trim = "" Then
                 Msg.Mesaj("Lütfen Application Id Alanını Doldurun ...", True)
                 txtApplicationId.Focus()
+                Exit Sub
             End If
             If txtBranchCode.Text.Trim = "" Then
                 Msg.Mesaj("Lütfen Branch code Alanını Doldurun ...", True)
                 txtBranchCode.Focus()
+                Exit Sub
             End If
             If txtOtoAktarim.Text.Trim = "" Then
                 Msg.Mesaj("Lütfen Oto. Aktarım Zamanlaması Alanını Doldurun ...", True)
                 txtOtoAktarim.Focus()
+                Exit Sub
             End If
 
             If (Msg.Sor(Msg.AskSave, False) = DialogResult.OK) Then
@@ -59,10 +65,11 @@ Public Class FrmKullaniciBilgileri
                 Exit Sub
             End If
             AyarYaz()
+            bekle = False
 
             Msg.Mesaj(Msg.Saved, False)
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -77,7 +84,7 @@ Public Class FrmKullaniciBilgileri
                 writer.WriteLine("OtoAktarimZamanlamasi=" + txtOtoAktarim.Text.Trim)
             End Using
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
@@ -98,8 +105,8 @@ Public Class FrmKullaniciBilgileri
                             txtApplicationId.Text = CInt(line.Replace("ApplicationId=", ""))
                             GirisBilgileri.ApplicationId = CInt(line.Replace("ApplicationId=", ""))
                         ElseIf line.StartsWith("BranchCode=") Then
-                            txtBranchCode.Text = CInt(line.Replace("BranchCode=", ""))
-                            GirisBilgileri.BranchCode = CInt(line.Replace("BranchCode=", ""))
+                            txtBranchCode.Text = line.Replace("BranchCode=", "")
+                            GirisBilgileri.BranchCode = line.Replace("BranchCode=", "")
                         ElseIf line.StartsWith("OtoAktarimZamanlamasi=") Then
                             txtOtoAktarim.Text = CInt(line.Replace("OtoAktarimZamanlamasi=", ""))
                             GirisBilgileri.OtoAktarimZamanlamasi = CInt(line.Replace("OtoAktarimZamanlamasi=", ""))
@@ -113,7 +120,7 @@ Public Class FrmKullaniciBilgileri
         End Try
     End Function
 
-    Private Sub txtUsername_TextChanged(sender As Object, e As EventArgs) Handles txtApplicationId.TextChanged, txtUsername.TextChanged, txtPassword.TextChanged, txtBranchCode.TextChanged
+    Private Sub txtUsername_TextChanged(sender As Object, e As EventArgs) Handles txtApplicationId.TextChanged, txtUsername.TextChanged, txtPassword.TextChanged, txtBranchCode.TextChanged, txtOtoAktarim.TextChanged
         Try
             bekle = True
         Catch ex As Exception

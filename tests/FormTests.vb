@@ -27,27 +27,29 @@ Public Class FormTests
             For Each t In {f.txtUsername, f.txtPassword, f.txtApplicationId, f.txtBranchCode, f.txtOtoAktarim}
                 t.Text = ""
             Next
-            Dim metinler = Kutular.Calistir(Sub() f.btnKaydet.PerformClick(),
-                                            DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.Cancel)
-            Assert.Equal(6, metinler.Count)
-            Assert.Contains("Username", metinler(0))
-            Assert.Contains("Oto. Aktarım", metinler(4))
-            Assert.Contains("60000", File.ReadAllText(IniYolu))
+            Dim metinler = Kutular.Calistir(Sub() f.btnKaydet.PerformClick())
+            Assert.Contains("Username", metinler.Single())
 
             f.txtUsername.Text = "yeni"
             f.txtPassword.Text = "sifre"
             f.txtApplicationId.Text = "7"
             f.txtBranchCode.Text = "4401"
+            metinler = Kutular.Calistir(Sub() f.btnKaydet.PerformClick())
+            Assert.Contains("Oto. Aktarım", metinler.Single())
+            Assert.Contains("60000", File.ReadAllText(IniYolu))
+
             f.txtOtoAktarim.Text = "1000"
             metinler = Kutular.Calistir(Sub() f.btnKaydet.PerformClick(), DialogResult.OK, DialogResult.OK)
             Assert.Equal(2, metinler.Count)
             Assert.Equal({"[GirisBilgileri]", "Username=yeni", "Password=sifre", "ApplicationId=7", "BranchCode=4401", "OtoAktarimZamanlamasi=1000"}, File.ReadAllLines(IniYolu))
             Assert.Equal(1000, New FrmKullaniciBilgileri().AyarOku().OtoAktarimZamanlamasi)
 
+            f.txtOtoAktarim.Text = "2000"
             metinler = Kutular.Calistir(Sub() f.btnKapat.PerformClick(), DialogResult.Cancel)
             Assert.Single(metinler)
             Assert.False(f.IsDisposed)
-            Kutular.Calistir(Sub() f.btnKapat.PerformClick(), DialogResult.OK)
+            Kutular.Calistir(Sub() f.btnKaydet.PerformClick(), DialogResult.OK, DialogResult.OK)
+            Assert.Empty(Kutular.Calistir(Sub() f.btnKapat.PerformClick()))
             Assert.True(f.IsDisposed)
         Finally
             f.Dispose()
