@@ -48,6 +48,9 @@ Public Class AktarIrsaliyeTests
         Aktar("D1", 1, Satir("DAHİLİ", "S1", 1))
         Assert.Equal({"120 0002", "KÖPRÜLÜ OTO SERVİS TİCARET LTD. ŞTİ", "5860112203"}, {Fis("D1")("IRSFISCARKOD"), Fis("D1")("IRSFISCARUNVAN"), Fis("D1")("IRSFISVERHESNO")})
         Assert.Equal(4, Sorgu("SELECT COUNT(*) FROM {db}..CARKART").Rows(0)(0))
+
+        Aktar("N1", 1, Satir("C99999", "S1", 1))
+        Assert.True(sonuc)
     End Sub
 
     <Fact>
@@ -84,6 +87,9 @@ Public Class AktarIrsaliyeTests
         Assert.False(sonuc)
         Assert.Equal({"D-F2 Nolu Fatura Daha Önce Aktarılmış ..."}, metinler)
         Assert.Equal(1, Sorgu("SELECT COUNT(*) FROM {db}..IRSFIS").Rows(0)(0))
+
+        Aktar("F1", 1)
+        Assert.True(sonuc)
     End Sub
 
 End Class

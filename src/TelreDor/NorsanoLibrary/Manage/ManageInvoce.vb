@@ -351,6 +351,8 @@ Public Class ManageInvoce
 
         Catch ex As Exception
             Throw ex
+        Finally
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
         End Try
     End Sub
 
@@ -527,6 +529,8 @@ Public Class ManageInvoce
         Catch ex1 As Exception
             Hata(ex1)
             Throw
+        Finally
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
         End Try
     End Sub
     ''' <summary>
@@ -968,10 +972,10 @@ Public Class ManageInvoce
             Try
                 CmGonder.Parameters.Clear()
                 CmGonder.Parameters.AddWithValue("@HeaderId", If(HeaderId, ""))
-                ' Any TBAGLANTI row with this HeaderId counts as already posted. That includes the
-                ' customer, stock and service card rows that InsertLog writes before the delivery
-                ' note itself exists.
-                CmGonder.CommandText = "SELECT COUNT(*) FROM " & SirketName & "..TBAGLANTI WHERE TBAGIRSHEADERID=@HeaderId"
+                ' Only the delivery note row in TBAGLANTI for this HeaderId counts as already
+                ' posted. The customer, stock and service card rows that InsertLog writes before
+                ' the delivery note itself exists do not count.
+                CmGonder.CommandText = "SELECT COUNT(*) FROM " & SirketName & "..TBAGLANTI WHERE TBAGIRSHEADERID=@HeaderId AND TBAGMODUL=" & CInt(Enums.Moduller.MODUL_IRSALIYE)
                 Dim kont As Integer = CmGonder.ExecuteScalar
                 ' The duplicate path still commits, because the UPDATE to FiStatus 4 runs inside
                 ' Tran. Without the commit the invoice would stay in the pending list. @HeaderId
@@ -1101,11 +1105,11 @@ Public Class ManageInvoce
                     Dim KimlikListGrup As New List(Of Tfon.Data.Eta.Models.ModelCariGrup.KIMLIKLER)
                     Dim ManageCari As New Tfon.Data.Eta.Manage.ManageCari(CmGonder, MasterName, KulKod)
 
-                    If Cust.Data(0).Address.Length > 80 Then
-                        GuncelAdres = Cust.Data(0).Address.Substring(0, 79)
+                    If Cust.Data IsNot Nothing AndAlso Cust.Data(0).Address.Length > 80 Then
+                        GuncelAdres = Cust.Data(0).Address.Substring(0, 80)
                         GuncelAdres2 = Cust.Data(0).Address.Substring(80, Math.Min(80, Cust.Data(0).Address.Length - 80))
                     Else
-                        GuncelAdres = Cust.Data(0).Address
+                        GuncelAdres = If(Cust.Data Is Nothing, "", Cust.Data(0).Address)
                     End If
 
                     KimlikListGrup.Add(New Tfon.Data.Eta.Models.ModelCariGrup.KIMLIKLER With {
@@ -1124,8 +1128,8 @@ Public Class ManageInvoce
                     .ADRADRES1 = GuncelAdres,
                     .ADRADRES2 = GuncelAdres2,
                     .ADRULKE = "TÜRKİYE",
-                    .ADRIL = Cust.Data(0).City,
-                    .ADRILCE = Cust.Data(0).District,
+                    .ADRIL = If(Cust.Data Is Nothing, "", Cust.Data(0).City),
+                    .ADRILCE = If(Cust.Data Is Nothing, "", Cust.Data(0).District),
                     .ADRTEL1 = GuncelTelNo,
                     .ADREMAIL1 = GuncelMail
                     })
@@ -1138,8 +1142,8 @@ Public Class ManageInvoce
                                           .CARKOD = CariKod2,
                                           .CARUNVAN = GuncelCariAd,
                                           .CARVERHESNO = VergiNo,
-                                          .CARVERDAIRE = Cust.Data(0).TaxOffice,
-                                          .CAREFATFLAG = If(Cust.Data(0).EInvoice = True, 1, 0),
+                                          .CARVERDAIRE = If(Cust.Data Is Nothing, "", Cust.Data(0).TaxOffice),
+                                          .CAREFATFLAG = If(Cust.Data IsNot Nothing AndAlso Cust.Data(0).EInvoice = True, 1, 0),
                                           .CARSEVNO = KulSevNo,
                                           .CARCALFLAG = Tfon.Enums.Eta.CalFlag.BASILI,
                                           .CARYAZADRNO = 1,
@@ -1153,7 +1157,7 @@ Public Class ManageInvoce
                                           })
 
                     ' Logged under the invoice's HeaderId. Through the separate connection of bm
-                    ' this row survives a rollback and counts in the duplicate check at the top.
+                    ' this row survives a rollback, but the duplicate check at the top ignores it.
                     ManageCari.InsertCari(CariListGrup)
                     bm.InsertLog(IrsGuid:=HeaderId, IrsEtaRefNo:=0, PcAdi:=BilgiMerkezi.PC_ADI,
                                      PcMac:=BilgiMerkezi.MACID, PcIp:=BilgiMerkezi.IPADRES,
