@@ -975,7 +975,7 @@ Public Class ManageInvoce
                 ' Only the delivery note row in TBAGLANTI for this HeaderId counts as already
                 ' posted. The customer, stock and service card rows that InsertLog writes before
                 ' the delivery note itself exists do not count.
-                CmGonder.CommandText = "SELECT COUNT(*) FROM " & SirketName & "..TBAGLANTI WHERE TBAGIRSHEADERID=@HeaderId AND TBAGMODUL=" & CInt(Enums.Moduller.MODUL_IRSALIYE)
+                CmGonder.CommandText = "SELECT COUNT(*) FROM " & SirketName & "..TBAGLANTI WHERE TBAGIRSHEADERID=@HeaderId AND TBAGMODUL=" & Enums.Moduller.MODUL_IRSALIYE
                 Dim kont As Integer = CmGonder.ExecuteScalar
                 ' The duplicate path still commits, because the UPDATE to FiStatus 4 runs inside
                 ' Tran. Without the commit the invoice would stay in the pending list. @HeaderId
