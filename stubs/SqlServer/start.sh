@@ -15,8 +15,13 @@ listening() { (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null; }
 # PostgreSQL
 ver=$(ls /usr/lib/postgresql | sort -V | tail -1)
 pg_lsclusters -h | grep -q "^$ver main " || pg_createcluster "$ver" main
-# a cluster that is down owns no socket lock: one left by a killed server can name a reused PID
-pg_ctlcluster "$ver" main status >/dev/null 2>&1 || { rm -f /var/run/postgresql/.s.PGSQL.*.lock; pg_ctlcluster "$ver" main start; }
+if ! pg_ctlcluster "$ver" main status >/dev/null 2>&1; then
+  # a cluster that is down owns no socket lock: one left by a killed server can name a reused PID
+  rm -f /var/run/postgresql/.s.PGSQL.*.lock
+  pg_ctlcluster "$ver" main start
+  # a stand-in still running holds connections that the stop ended: it starts afresh below
+  if pkill -f "SqlServer.dll $port"; then while listening "$port"; do sleep 0.2; done; fi
+fi
 for i in $(seq 1 60); do pg_isready -q -h 127.0.0.1 && break; sleep 0.5; done
 as_postgres psql -qtAc "SELECT 1 FROM pg_roles WHERE rolname='tds'" | grep -q 1 ||
   as_postgres psql -qc "CREATE ROLE tds LOGIN SUPERUSER PASSWORD 'tds'"
