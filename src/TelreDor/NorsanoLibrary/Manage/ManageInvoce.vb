@@ -524,8 +524,6 @@ Public Class ManageInvoce
                     Throw
                 End Try
             End Try
-
-            If Baglan.State = ConnectionState.Open Then Baglan.Close()
         Catch ex1 As Exception
             Hata(ex1)
             Throw
