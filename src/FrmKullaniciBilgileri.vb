@@ -78,7 +78,7 @@ Public Class FrmKullaniciBilgileri
             Using writer As New StreamWriter(path)
                 writer.WriteLine("[GirisBilgileri]")
                 writer.WriteLine("Username=" + txtUsername.Text.Trim)
-                writer.WriteLine("Password=" + txtPassword.Text.Trim)
+                writer.WriteLine("Password=" + Convert.ToBase64String(ProtectedData.Protect(Encoding.UTF8.GetBytes(txtPassword.Text.Trim), Nothing, DataProtectionScope.CurrentUser)))
                 writer.WriteLine("ApplicationId=" + txtApplicationId.Text.Trim)
                 writer.WriteLine("BranchCode=" + txtBranchCode.Text.Trim)
                 writer.WriteLine("OtoAktarimZamanlamasi=" + txtOtoAktarim.Text.Trim)
@@ -99,8 +99,8 @@ Public Class FrmKullaniciBilgileri
                             txtUsername.Text = line.Replace("Username=", "")
                             GirisBilgileri.Username = line.Replace("Username=", "")
                         ElseIf line.StartsWith("Password=") Then
-                            txtPassword.Text = line.Replace("Password=", "")
-                            GirisBilgileri.Password = line.Replace("Password=", "")
+                            txtPassword.Text = SifreCoz(line.Replace("Password=", ""))
+                            GirisBilgileri.Password = SifreCoz(line.Replace("Password=", ""))
                         ElseIf line.StartsWith("ApplicationId=") Then
                             txtApplicationId.Text = CInt(line.Replace("ApplicationId=", ""))
                             GirisBilgileri.ApplicationId = CInt(line.Replace("ApplicationId=", ""))
@@ -117,6 +117,15 @@ Public Class FrmKullaniciBilgileri
             Return GirisBilgileri
         Catch ex As Exception
             Throw ex
+        End Try
+    End Function
+
+    ''' A password saved here is protected for the current user; one written in plain text is read as it is.
+    Private Function SifreCoz(deger As String) As String
+        Try
+            Return Encoding.UTF8.GetString(ProtectedData.Unprotect(Convert.FromBase64String(deger), Nothing, DataProtectionScope.CurrentUser))
+        Catch ex As Exception
+            Return deger
         End Try
     End Function
 

@@ -41,8 +41,10 @@ Public Class FormTests
             f.txtOtoAktarim.Text = "1000"
             metinler = Kutular.Calistir(Sub() f.btnKaydet.PerformClick(), DialogResult.OK, DialogResult.OK)
             Assert.Equal(2, metinler.Count)
-            Assert.Equal({"[GirisBilgileri]", "Username=yeni", "Password=sifre", "ApplicationId=7", "BranchCode=4401", "OtoAktarimZamanlamasi=1000"}, File.ReadAllLines(IniYolu))
-            Assert.Equal(1000, New FrmKullaniciBilgileri().AyarOku().OtoAktarimZamanlamasi)
+            Assert.Equal({"[GirisBilgileri]", "Username=yeni", "ApplicationId=7", "BranchCode=4401", "OtoAktarimZamanlamasi=1000"}, File.ReadAllLines(IniYolu).Where(Function(s) Not s.StartsWith("Password=")))
+            Assert.DoesNotContain("sifre", File.ReadAllText(IniYolu))
+            Dim okunan = New FrmKullaniciBilgileri().AyarOku()
+            Assert.Equal({"1000", "sifre"}, {okunan.OtoAktarimZamanlamasi.ToString(), okunan.Password})
 
             f.txtOtoAktarim.Text = "2000"
             metinler = Kutular.Calistir(Sub() f.btnKapat.PerformClick(), DialogResult.Cancel)
