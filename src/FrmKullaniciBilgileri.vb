@@ -99,8 +99,8 @@ Public Class FrmKullaniciBilgileri
                             txtUsername.Text = line.Replace("Username=", "")
                             GirisBilgileri.Username = line.Replace("Username=", "")
                         ElseIf line.StartsWith("Password=") Then
-                            txtPassword.Text = SifreCoz(line.Replace("Password=", ""))
                             GirisBilgileri.Password = SifreCoz(line.Replace("Password=", ""))
+                            txtPassword.Text = GirisBilgileri.Password
                         ElseIf line.StartsWith("ApplicationId=") Then
                             txtApplicationId.Text = CInt(line.Replace("ApplicationId=", ""))
                             GirisBilgileri.ApplicationId = CInt(line.Replace("ApplicationId=", ""))
